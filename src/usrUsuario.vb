@@ -172,7 +172,7 @@ Public Class usrUsuario
         Dim DRow As DataRow
 
         Tabla.Columns.Add("Nombre")
-        Tabla.Columns.Add("id")
+        Tabla.Columns.Add("id", GetType(Integer))
         For Each Rol As wsLanbeto.Rol In Roles
             DRow = Tabla.NewRow
             DRow(0) = Rol.Nombre

@@ -96,7 +96,7 @@ Public Module Interfaz
 
     ''' <summary>Clicks the toolbar or window button whose text is Texto.</summary>
     Public Sub Pulsar(ByVal Ventana As Control, ByVal Texto As String)
-        Dim item As ToolStripItem = Controles(Of ToolStrip)(Ventana).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).FirstOrDefault(Function(i) i.Text = Texto)
+        Dim item As ToolStripItem = Controles(Of ToolStrip)(Ventana).Where(Function(b) Not TypeOf b Is StatusStrip).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).FirstOrDefault(Function(i) i.Text = Texto)
         If item IsNot Nothing Then
             item.PerformClick()
         Else
@@ -105,7 +105,7 @@ Public Module Interfaz
     End Sub
 
     Public Function Botones(ByVal Ventana As Control) As List(Of String)
-        Return Controles(Of ToolStrip)(Ventana).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text).ToList()
+        Return Controles(Of ToolStrip)(Ventana).Where(Function(b) Not TypeOf b Is StatusStrip).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text).ToList()
     End Function
 
     Public Function Estado(ByVal Ventana As Control) As String
@@ -140,6 +140,10 @@ Public Module Interfaz
                                                      buscado = True
                                                      Return False
                                                  End If
+                                                 ' Every row shown matches the text searched.
+                                                 For Each r As DataGridViewRow In grid.Rows
+                                                     If Not r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.Value).IndexOf(Texto, StringComparison.OrdinalIgnoreCase) >= 0) Then Throw New Exception("Fila que no cumple el filtro " & Texto)
+                                                 Next
                                                  Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(Columna).Value) = Valor)
                                                  grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
                                                  Pulsar(b, "Aceptar")
