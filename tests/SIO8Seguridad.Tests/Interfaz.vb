@@ -7,6 +7,7 @@ Public Module Interfaz
     Private Puente As Control
     Private Relojes As New List(Of Timer)
     Private FalloPaso As String
+    Private Bloqueada As Boolean
 
     ''' <summary>Runs Accion on the UI thread and waits for it; a failure there fails the test.</summary>
     Public Sub EnUI(ByVal Accion As Action)
@@ -24,18 +25,25 @@ Public Module Interfaz
         End If
         Dim fallo As Exception = Nothing
         FalloPaso = Nothing
-        Puente.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 Accion()
-                                             Catch ex As Exception
-                                                 fallo = ex
-                                             Finally
-                                                 For Each reloj As Timer In Relojes
-                                                     reloj.Dispose()
-                                                 Next
-                                                 Relojes.Clear()
-                                             End Try
-                                         End Sub))
+        If Bloqueada Then Throw New Exception("La interfaz quedo bloqueada en una prueba anterior")
+        Dim llamada As IAsyncResult = Puente.BeginInvoke(New MethodInvoker(
+            Sub()
+                Try
+                    Accion()
+                Catch ex As Exception
+                    fallo = ex
+                Finally
+                    For Each reloj As Timer In Relojes
+                        reloj.Dispose()
+                    Next
+                    Relojes.Clear()
+                End Try
+            End Sub))
+        ' A window left waiting (a message nobody answers) fails the test instead of hanging the run.
+        If Not llamada.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then
+            Bloqueada = True
+            Throw New Exception("La interfaz no respondio en 2 minutos")
+        End If
         If fallo IsNot Nothing Then Throw New Exception(fallo.ToString())
         If FalloPaso IsNot Nothing Then Throw New Exception(FalloPaso)
     End Sub
