@@ -30,6 +30,7 @@ Namespace SIO8Plantillas
         Private Shared ReadOnly Soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
 
         Private _Usuario As String = ""
+        Private Ajustes As System.Configuration.SettingsBase
         Private Barra As New FlowLayoutPanel With {.Dock = DockStyle.Left, .Width = 150, .FlowDirection = FlowDirection.TopDown, .BackColor = Color.SteelBlue}
         Private Herramientas As New ToolStrip
         Private Contenido As New Panel With {.Dock = DockStyle.Fill}
@@ -225,10 +226,13 @@ Namespace SIO8Plantillas
             End Using
         End Function
 
-        ''' <summary>A service address from the program's settings (My.Settings).</summary>
+        ''' <summary>A service address from the program's settings (My.Settings), found once.</summary>
         Private Function Direccion(ByVal Ajuste As String) As String
-            Dim tipo As Type = Me.GetType().Assembly.GetTypes().First(Function(t) t.Name = "MySettings")
-            Return CStr(CType(tipo.GetProperty("Default").GetValue(Nothing, Nothing), System.Configuration.SettingsBase)(Ajuste))
+            If Ajustes Is Nothing Then
+                Dim tipo As Type = Me.GetType().Assembly.GetTypes().First(Function(t) t.Name = "MySettings")
+                Ajustes = CType(tipo.GetProperty("Default").GetValue(Nothing, Nothing), System.Configuration.SettingsBase)
+            End If
+            Return CStr(Ajustes(Ajuste))
         End Function
     End Class
 End Namespace

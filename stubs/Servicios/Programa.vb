@@ -90,10 +90,11 @@ Public Class Servidor
                 Return Valor(rol, "LlaveRol")
             Case "ModificaRol"
                 ' Deactivating is EliminaRol's: here Activo can only turn a role active again.
-                Dim rol As XElement = Buscar("Roles", "LlaveRol", Dato(P.Element(Ns + "rol"), "LlaveRol"))
-                rol.SetElementValue("Nombre", Dato(P.Element(Ns + "rol"), "Nombre"))
-                rol.SetElementValue("Descripcion", Dato(P.Element(Ns + "rol"), "Descripcion"))
-                If Dato(P.Element(Ns + "rol"), "Activo") = "true" Then rol.SetElementValue("Activo", True)
+                Dim enviado As XElement = P.Element(Ns + "rol")
+                Dim rol As XElement = Buscar("Roles", "LlaveRol", Dato(enviado, "LlaveRol"))
+                rol.SetElementValue("Nombre", Dato(enviado, "Nombre"))
+                rol.SetElementValue("Descripcion", Dato(enviado, "Descripcion"))
+                If Dato(enviado, "Activo") = "true" Then rol.SetElementValue("Activo", True)
             Case "EliminaRol"
                 Buscar("Roles", "LlaveRol", Dato(P.Element(Ns + "rol"), "LlaveRol")).SetElementValue("Activo", False)
             Case "Actualiza_Permisos"

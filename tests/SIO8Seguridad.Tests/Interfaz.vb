@@ -102,9 +102,13 @@ Public Module Interfaz
         Return lista
     End Function
 
+    Private Function ItemsDeBarra(ByVal Ventana As Control) As IEnumerable(Of ToolStripItem)
+        Return Controles(Of ToolStrip)(Ventana).Where(Function(b) Not TypeOf b Is StatusStrip).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)())
+    End Function
+
     ''' <summary>Clicks the toolbar or window button whose text is Texto.</summary>
     Public Sub Pulsar(ByVal Ventana As Control, ByVal Texto As String)
-        Dim item As ToolStripItem = Controles(Of ToolStrip)(Ventana).Where(Function(b) Not TypeOf b Is StatusStrip).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).FirstOrDefault(Function(i) i.Text = Texto)
+        Dim item As ToolStripItem = ItemsDeBarra(Ventana).FirstOrDefault(Function(i) i.Text = Texto)
         If item IsNot Nothing Then
             item.PerformClick()
         Else
@@ -113,7 +117,7 @@ Public Module Interfaz
     End Sub
 
     Public Function Botones(ByVal Ventana As Control) As List(Of String)
-        Return Controles(Of ToolStrip)(Ventana).Where(Function(b) Not TypeOf b Is StatusStrip).SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text).ToList()
+        Return ItemsDeBarra(Ventana).Select(Function(i) i.Text).ToList()
     End Function
 
     Public Function Estado(ByVal Ventana As Control) As String

@@ -6,6 +6,7 @@ Imports SIO8Seguridad.ModGlobal
 ''' </summary>
 Public Class Pruebas
     Private Shared ReadOnly Marca As String = Date.Now.ToString("HHmmssfff")
+    Private Shared ReadOnly RutaLog As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmPrincipal).Assembly.Location), "Security.log")
 
     Private Shared Function Nodo(ByVal Arbol As TreeView, ByVal Texto As String) As TreeNode
         Return Arbol.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = Texto)
@@ -30,8 +31,7 @@ Public Class Pruebas
 
     <Fact>
     Public Sub Inicio_AbreLaVentanaDelUsuarioYRegistraElInicio()
-        Dim log As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmPrincipal).Assembly.Location), "Security.log")
-        Dim antes As Integer = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
+        Dim antes As Integer = If(IO.File.Exists(RutaLog), IO.File.ReadAllLines(RutaLog).Length, 0)
         EnUI(Sub()
                  Dim f As frmPrincipal = Iniciar("admin")
                  Assert.True(f.Visible)
@@ -39,7 +39,7 @@ Public Class Pruebas
                  Assert.Equal("Security", f.Text)
                  f.Close()
              End Sub)
-        Dim nuevas As String() = IO.File.ReadAllLines(log).Skip(antes).ToArray()
+        Dim nuevas As String() = IO.File.ReadAllLines(RutaLog).Skip(antes).ToArray()
         Assert.Contains(nuevas, Function(l) l.Contains("admin") And l.EndsWith("Inicio Aplicacion"))
     End Sub
 
@@ -331,7 +331,6 @@ Public Class Pruebas
     <Fact>
     Public Sub Usuarios_GuardarRechazaSinFotoAdministradorSinPermisoYUsuarioExistente()
         Dim login As String = "rechazado" & Marca
-        Dim log As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmPrincipal).Assembly.Location), "Security.log")
         EnUI(Sub()
                  Dim f As frmPrincipal = Iniciar("admin")
                  Pulsar(f, "Usuarios")
@@ -354,7 +353,7 @@ Public Class Pruebas
              End Sub)
         Assert.Empty(ws.BuscarUsuario(0, login))
         Assert.Single(ws.BuscarUsuario(0, "invitado"))
-        Assert.Contains("El usuario invitado ya existe", IO.File.ReadAllLines(log).Last())
+        Assert.Contains("El usuario invitado ya existe", IO.File.ReadAllLines(RutaLog).Last())
     End Sub
 
     <Fact>
