@@ -3,17 +3,25 @@
 # the tests under Mono and Xvfb. Its last line reads "N passed, N failed".
 set -uo pipefail
 cd "$(dirname "$0")"
-if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
-  apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth || exit 1
+if ! command -v mono >/dev/null || ! command -v Xvfb >/dev/null || ! command -v xdpyinfo >/dev/null; then
+  apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb x11-utils curl || exit 1
 fi
 dotnet build SIO8Seguridad.slnx -c Debug -v q -nologo || exit 1
 PKG=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 mono stubs/Servicios/bin/Debug/net48/Servicios.exe > stubs/Servicios/bin/Servicios.log 2>&1 &
 SERVICIOS=$!
-trap 'kill $SERVICIOS 2>/dev/null' EXIT
+# Xvfb on the first free display, used once it answers (xvfb-run's cookie and ready signal
+# were seen to leave the display unopenable on a first run)
+PANTALLA=99
+while [ -e /tmp/.X$PANTALLA-lock ] || [ -e /tmp/.X11-unix/X$PANTALLA ]; do PANTALLA=$((PANTALLA + 1)); done
+Xvfb :$PANTALLA -screen 0 1280x1024x24 -nolisten tcp > /dev/null 2>&1 &
+XVFB=$!
+trap 'kill $SERVICIOS $XVFB 2>/dev/null' EXIT
+export DISPLAY=:$PANTALLA
+for i in $(seq 1 150); do xdpyinfo > /dev/null 2>&1 && break; sleep 0.2; done
 for i in $(seq 1 50); do curl -s -o /dev/null http://localhost:8731/ && break; sleep 0.2; done
 export MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$PKG/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+mono "$PKG/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/SIO8Seguridad.Tests/bin/Debug/net48/SIO8Seguridad.Tests.dll -parallel none -noshadow 2>&1 | tee tests/resultado.txt
 TOTAL=$(grep -oE 'Total: [0-9]+' tests/resultado.txt | grep -oE '[0-9]+' || echo 0)
 FALLAS=$(grep -oE 'Failed: [0-9]+' tests/resultado.txt | grep -oE '[0-9]+' || echo 0)
