@@ -85,6 +85,52 @@ Public Module Interfaz
                            End Function, Function(f) f.GetType().Name = "MessageBoxForm")
     End Sub
 
+    ''' <summary>
+    ''' Starts the program as its own start does (its Main, its configuration file and so its user
+    ''' settings) in a domain of its own, so that a second call is a new start. Preparar runs there
+    ''' first and sets up what drives the window (AlAbrir); a failure there fails the test.
+    ''' </summary>
+    Public Sub Ejecutar(ByVal Preparar As CrossAppDomainDelegate)
+        Dim programa As String = GetType(frmPrincipal).Assembly.Location
+        Dim ajustes As AppDomainSetup = AppDomain.CurrentDomain.SetupInformation
+        ajustes.ConfigurationFile = programa & ".config"
+        Dim dominio As AppDomain = AppDomain.CreateDomain("Programa", Nothing, ajustes)
+        Dim fallo As Object = Nothing
+        Dim hilo As New Threading.Thread(Sub()
+                                             Try
+                                                 dominio.DoCallBack(Preparar)
+                                                 dominio.ExecuteAssemblyByName(GetType(frmPrincipal).Assembly.GetName())
+                                                 fallo = dominio.GetData("Fallo")
+                                             Catch ex As Exception
+                                                 fallo = ex.ToString()
+                                             End Try
+                                         End Sub) With {.IsBackground = True}
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        If Not hilo.Join(TimeSpan.FromMinutes(2)) Then Throw New Exception("El programa no termino en 2 minutos")
+        AppDomain.Unload(dominio)
+        If fallo IsNot Nothing Then Throw New Exception(CStr(fallo))
+    End Sub
+
+    ''' <summary>In the program's domain: once its main window shows, signed in as Login, runs Paso on it and closes it.</summary>
+    Public Sub AlAbrir(ByVal Login As String, ByVal Paso As Action(Of frmPrincipal))
+        SIO8Plantillas.frmPrincipal.Login = Login
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   Dim f As frmPrincipal = Application.OpenForms.OfType(Of frmPrincipal)().FirstOrDefault(Function(x) x.Visible)
+                                   ' Once the window is the only one open (the start's wait form has closed).
+                                   If f Is Nothing Or Application.OpenForms.Count > 1 Then Return
+                                   reloj.Stop()
+                                   Try
+                                       Paso(f)
+                                   Catch ex As Exception
+                                       AppDomain.CurrentDomain.SetData("Fallo", ex.ToString())
+                                   End Try
+                                   f.Close()
+                               End Sub
+        reloj.Start()
+    End Sub
+
     ''' <summary>Opens the main window signed in as Login.</summary>
     Public Function Iniciar(ByVal Login As String) As frmPrincipal
         SIO8Plantillas.frmPrincipal.Login = Login

@@ -397,32 +397,39 @@ Public Class Pruebas
 
     <Fact>
     Public Sub Config_GuardaLaEstacionDelEquipoYCancelarNoLaCambia()
-        Dim ajustes = Global.SIO8Seguridad.My.MySettings.Default
-        ajustes.Estacion = 0
-        EnUI(Sub()
-                 Dim f As frmPrincipal = Iniciar("admin")
-                 Pulsar(f, "Config")
-                 Dim c As ctrConfiguracion = Controles(Of ctrConfiguracion)(f).Single()
-                 Assert.Equal({"Estacion Centro", "Estacion Sur"}, c.lstEstaciones.Items.Cast(Of Object)().Select(Function(x) CStr(x)))
-                 Assert.Empty(Botones(f))
-                 c.GuardarConfiguracion()
-                 Assert.Equal("Seleccione la Estacion de este Equipo", Estado(f))
-                 c.lstEstaciones.SelectedIndex = 1
-                 Assert.Equal({"Cancelar", "Guardar"}, Botones(f))
-                 Pulsar(f, "Guardar")
-                 Assert.Contains("Estacion Sur", Estado(f))
-                 c.lstEstaciones.SelectedIndex = 0
-                 Pulsar(f, "Cancelar")
-                 Assert.Equal(-1, c.lstEstaciones.SelectedIndex)
-                 f.Close()
-             End Sub)
-        ajustes.Reload()
-        Assert.Equal(201, ajustes.Estacion)
-        EnUI(Sub()
-                 Dim f As frmPrincipal = Iniciar("admin")
-                 Assert.Equal("Estacion Sur", Controles(Of ctrConfiguracion)(f).Single().lstEstaciones.Text)
-                 f.Close()
-             End Sub)
+        ' The program's user settings go to a folder of the test's own, empty at the first start.
+        Dim datos As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        Dim carpeta As String = IO.Path.Combine(IO.Path.GetTempPath(), "SIO8Seguridad." & Marca)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", carpeta)
+        Try
+            Ejecutar(AddressOf ElegirEstacionSur)
+            Ejecutar(AddressOf VerEstacionSur)
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", datos)
+            If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
+        End Try
+    End Sub
+
+    Private Shared Sub ElegirEstacionSur()
+        AlAbrir("admin", Sub(f)
+                             Pulsar(f, "Config")
+                             Dim c As ctrConfiguracion = Controles(Of ctrConfiguracion)(f).Single()
+                             Assert.Equal({"Estacion Centro", "Estacion Sur"}, c.lstEstaciones.Items.Cast(Of Object)().Select(Function(x) CStr(x)))
+                             Assert.Empty(Botones(f))
+                             c.GuardarConfiguracion()
+                             Assert.Equal("Seleccione la Estacion de este Equipo", Estado(f))
+                             c.lstEstaciones.SelectedIndex = 1
+                             Assert.Equal({"Cancelar", "Guardar"}, Botones(f))
+                             Pulsar(f, "Guardar")
+                             Assert.Contains("Estacion Sur", Estado(f))
+                             c.lstEstaciones.SelectedIndex = 0
+                             Pulsar(f, "Cancelar")
+                             Assert.Equal(-1, c.lstEstaciones.SelectedIndex)
+                         End Sub)
+    End Sub
+
+    Private Shared Sub VerEstacionSur()
+        AlAbrir("admin", Sub(f) Assert.Equal("Estacion Sur", Controles(Of ctrConfiguracion)(f).Single().lstEstaciones.Text))
     End Sub
 
     <Fact>
