@@ -68,7 +68,9 @@ Public Class ctrTipoPermisos
 
     Public Sub Limpiar()
         txtModuloConfig.Text = ""
-        DataGridView1.DataSource = Nothing
+        ' The edit ends first: cleared while a cell is edited, the grid loses its new row.
+        DataGridView1.CurrentCell = Nothing
+        DataGridView1.Rows.Clear()
     End Sub
 
     Private Function ValidaModulo(ByVal Modulo As String) As Boolean
@@ -92,8 +94,12 @@ Public Class ctrTipoPermisos
     Public Sub Seleccionar(ByVal Modulo As String)
         txtModuloConfig.Text = Modulo
         If ValidaModulo(txtModuloConfig.Text) Then
-            DataGridView1.DataSource = Nothing
-            DataGridView1.DataSource = ObtenerTiposPermisos(txtModuloConfig.Text)
+            ' The rows are added to the grid itself: Mono's grid, bound to a data source, drops a
+            ' row that the user types in.
+            DataGridView1.Rows.Clear()
+            For Each Fila As DataRow In ObtenerTiposPermisos(txtModuloConfig.Text).Rows
+                DataGridView1.Rows.Add(Fila.ItemArray)
+            Next
             AcomodaColumnas()
         Else
             RaiseEvent Mensaje("El Modulo No Existe", "")

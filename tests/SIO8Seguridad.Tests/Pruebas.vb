@@ -367,9 +367,17 @@ Public Class Pruebas
                  Tecla(t.txtModuloConfig, Keys.F6)
                  Assert.Equal("Facturacion", t.txtModuloConfig.Text)
                  Assert.Equal({"Cancelar", "Guardar"}, Botones(f))
-                 Dim tabla As DataTable = CType(t.DataGridView1.DataSource, DataTable)
-                 Assert.Contains("Cancelar Facturas", tabla.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("DESCRIPCION"))))
-                 tabla.Rows.Add(nuevo, "Anular Vales")
+                 Dim g As DataGridView = t.DataGridView1
+                 Assert.Contains("Cancelar Facturas", g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+                 ' Typed into the new row as a user does: a cell edited, then the next cell chosen.
+                 Dim fila As Integer = g.NewRowIndex
+                 g.CurrentCell = g.Rows(fila).Cells(0)
+                 g.BeginEdit(True)
+                 g.EditingControl.Text = CStr(nuevo)
+                 g.CurrentCell = g.Rows(fila).Cells(1)
+                 g.BeginEdit(True)
+                 g.EditingControl.Text = "Anular Vales"
+                 g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
                  Pulsar(f, "Guardar")
                  Assert.Equal("Datos Guardados Correctamente", Estado(f))
                  f.Close()
@@ -388,6 +396,14 @@ Public Class Pruebas
                  Dim filas = t.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
                  Assert.Contains("Editar Permisos Seguridad", filas.Select(Function(r) CStr(r.Cells(1).Value)))
                  Assert.All(filas, Sub(r) Assert.True(r.ReadOnly))
+                 ' Cancelar while a new row is being typed empties the grid.
+                 Dim g As DataGridView = t.DataGridView1
+                 g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+                 g.BeginEdit(True)
+                 g.EditingControl.Text = "99"
+                 Pulsar(f, "Cancelar")
+                 g.Refresh()
+                 Assert.Equal(1, g.Rows.Count)
                  t.txtModuloConfig.Text = "NoExiste"
                  Tecla(t.txtModuloConfig, Keys.Enter)
                  Assert.Equal("El Modulo No Existe", Estado(f))
