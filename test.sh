@@ -16,7 +16,7 @@ PANTALLA=99
 while [ -e /tmp/.X$PANTALLA-lock ] || [ -e /tmp/.X11-unix/X$PANTALLA ]; do PANTALLA=$((PANTALLA + 1)); done
 Xvfb :$PANTALLA -screen 0 1280x1024x24 -nolisten tcp > /dev/null 2>&1 &
 XVFB=$!
-trap 'kill $SERVICIOS $XVFB 2>/dev/null' EXIT
+trap 'kill $SERVICIOS $XVFB 2>/dev/null; wait $XVFB 2>/dev/null' EXIT
 export DISPLAY=:$PANTALLA
 for i in $(seq 1 150); do xdpyinfo > /dev/null 2>&1 && break; sleep 0.2; done
 for i in $(seq 1 50); do curl -s -o /dev/null http://localhost:8731/ && break; sleep 0.2; done
