@@ -91,15 +91,15 @@ Public Module Interfaz
     ''' first and sets up what drives the window (AlAbrir); a failure there fails the test.
     ''' </summary>
     Public Sub Ejecutar(ByVal Preparar As CrossAppDomainDelegate)
-        Dim programa As String = GetType(frmPrincipal).Assembly.Location
+        Dim programa As Reflection.Assembly = GetType(frmPrincipal).Assembly
         Dim ajustes As AppDomainSetup = AppDomain.CurrentDomain.SetupInformation
-        ajustes.ConfigurationFile = programa & ".config"
+        ajustes.ConfigurationFile = programa.Location & ".config"
         Dim dominio As AppDomain = AppDomain.CreateDomain("Programa", Nothing, ajustes)
         Dim fallo As Object = Nothing
         Dim hilo As New Threading.Thread(Sub()
                                              Try
                                                  dominio.DoCallBack(Preparar)
-                                                 dominio.ExecuteAssemblyByName(GetType(frmPrincipal).Assembly.GetName())
+                                                 dominio.ExecuteAssemblyByName(programa.GetName())
                                                  fallo = dominio.GetData("Fallo")
                                              Catch ex As Exception
                                                  fallo = ex.ToString()
@@ -169,6 +169,13 @@ Public Module Interfaz
     Public Function Estado(ByVal Ventana As Control) As String
         Return Controles(Of StatusStrip)(Ventana).First().Items(0).Text
     End Function
+
+    ''' <summary>Types Texto into a grid cell as a user does: the cell becomes current and is edited.</summary>
+    Public Sub Escribir(ByVal Celda As DataGridViewCell, ByVal Texto As String)
+        Celda.DataGridView.CurrentCell = Celda
+        Celda.DataGridView.BeginEdit(True)
+        Celda.DataGridView.EditingControl.Text = Texto
+    End Sub
 
     ''' <summary>Double-clicks a tree node.</summary>
     Public Sub DobleClic(ByVal Nodo As TreeNode)

@@ -370,13 +370,9 @@ Public Class Pruebas
                  Dim g As DataGridView = t.DataGridView1
                  Assert.Contains("Cancelar Facturas", g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
                  ' Typed into the new row as a user does: a cell edited, then the next cell chosen.
-                 Dim fila As Integer = g.NewRowIndex
-                 g.CurrentCell = g.Rows(fila).Cells(0)
-                 g.BeginEdit(True)
-                 g.EditingControl.Text = CStr(nuevo)
-                 g.CurrentCell = g.Rows(fila).Cells(1)
-                 g.BeginEdit(True)
-                 g.EditingControl.Text = "Anular Vales"
+                 Dim fila As DataGridViewRow = g.Rows(g.NewRowIndex)
+                 Escribir(fila.Cells(0), CStr(nuevo))
+                 Escribir(fila.Cells(1), "Anular Vales")
                  g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
                  Pulsar(f, "Guardar")
                  Assert.Equal("Datos Guardados Correctamente", Estado(f))
@@ -398,9 +394,7 @@ Public Class Pruebas
                  Assert.All(filas, Sub(r) Assert.True(r.ReadOnly))
                  ' Cancelar while a new row is being typed empties the grid.
                  Dim g As DataGridView = t.DataGridView1
-                 g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
-                 g.BeginEdit(True)
-                 g.EditingControl.Text = "99"
+                 Escribir(g.Rows(g.NewRowIndex).Cells(0), "99")
                  Pulsar(f, "Cancelar")
                  g.Refresh()
                  Assert.Equal(1, g.Rows.Count)
