@@ -7,19 +7,20 @@ Public Class ctrTipoPermisos
     Event Busqueda(ByVal Obj As Object, ByVal Filtros As List(Of String), ByVal CampoRetorno As String, ByVal Tipo As Integer, ByVal ColumnaEsconder As String)
     Event Mensaje(ByVal str As String, ByVal log As String)
     Event EstadoBusqueda()
+    ' The module whose types the grid shows, set when Seleccionar loads them.
+    Private ModuloCargado As String = ""
 
     Private Function LeerTiposPermisos() As wsLanbeto.TipoPermisoEspecial()
         Dim Lista As New List(Of wsLanbeto.TipoPermisoEspecial)
         For Each row As DataGridViewRow In DataGridView1.Rows
             ' The new-row placeholder and rows with an empty or non-numeric ID are skipped, so
-            ' they are never sent.
-            If (row.Cells(0).Value <> "") And (IsNumeric(row.Cells(0).Value)) Then
+            ' they are never sent. A cell emptied by the user holds DBNull; its shown text is "".
+            If (row.Cells(0).FormattedValue <> "") And (IsNumeric(row.Cells(0).Value)) Then
                 Dim TipoPermiso As New wsLanbeto.TipoPermisoEspecial
                 TipoPermiso.ID = row.Cells(0).Value
-                TipoPermiso.Descripcion = row.Cells(1).Value
-                ' The module is read from the text box at save time, the value Guardar just
-                ' validated.
-                TipoPermiso.Modulo = txtModuloConfig.Text
+                TipoPermiso.Descripcion = row.Cells(1).FormattedValue
+                ' The module is the one the rows were loaded for, whatever the text box holds now.
+                TipoPermiso.Modulo = ModuloCargado
                 Lista.Add(TipoPermiso)
             End If
         Next
@@ -68,6 +69,7 @@ Public Class ctrTipoPermisos
 
     Public Sub Limpiar()
         txtModuloConfig.Text = ""
+        ModuloCargado = ""
         ' The edit ends first: cleared while a cell is edited, the grid loses its new row.
         DataGridView1.CurrentCell = Nothing
         DataGridView1.Rows.Clear()
@@ -81,7 +83,7 @@ Public Class ctrTipoPermisos
         End If
     End Function
     Public Sub Guardar()
-        If ValidaModulo(txtModuloConfig.Text) Then
+        If ValidaModulo(ModuloCargado) Then
             ws.GuardarTiposPermisosEspeciales(LeerTiposPermisos)
             ' Limpiar and the message run only if the service call returns without throwing.
             Limpiar()
@@ -97,6 +99,7 @@ Public Class ctrTipoPermisos
             ' The rows are added to the grid itself: Mono's grid, bound to a data source, drops a
             ' row that the user types in.
             DataGridView1.Rows.Clear()
+            ModuloCargado = txtModuloConfig.Text
             For Each Fila As DataRow In ObtenerTiposPermisos(txtModuloConfig.Text).Rows
                 DataGridView1.Rows.Add(Fila.ItemArray)
             Next

@@ -15,12 +15,13 @@ Public Class frmPrincipal
     Dim _Filtro As String
     ''' <summary>
     ''' If a search is already running, the request is dropped and the dialog keeps its current
-    ''' data. The filter is stored in fields because the worker reads it from there.
+    ''' data. The filter is stored in fields because the worker reads it from there, so only a search
+    ''' that starts sets them.
     ''' </summary>
     Private Sub busqueda_Buscar(ByVal Filtro As String, ByVal Tipo As Integer) Handles Busqueda.Buscar
-        _Filtro = Filtro
-        _TipoFiltro = Tipo
         If Not BackgroundWorker1.IsBusy Then
+            _Filtro = Filtro
+            _TipoFiltro = Tipo
             Busqueda.Cargando = True
             BackgroundWorker1.RunWorkerAsync()
         End If
@@ -37,6 +38,7 @@ Public Class frmPrincipal
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' RunWorkerCompleted is raised on the thread that started the worker, which here is the UI
         ' thread, so the dialog can be updated directly.
+        If e.Error IsNot Nothing Then MuestraMensaje("Hubo un error en la busqueda, revise el log", e.Error.Message)
         Busqueda.Datos = dtB
         Busqueda.Cargando = False
     End Sub
@@ -352,12 +354,12 @@ Public Class frmPrincipal
                 Select Case BotonTexto
                     Case "Nuevo"
                         Roles.NuevoRol()
-                        EstadoNuevo1()
                         NuevoRol = True
+                        EstadoNuevo1()
                     Case "Buscar"
+                        NuevoRol = False
                         EstadoNuevo1()
                         Roles.BuscarRol()
-                        NuevoRol = False
                     Case "Cancelar"
                         EstadoInicio1()
                         Roles.Limpiar()
@@ -373,8 +375,8 @@ Public Class frmPrincipal
                         NuevoUsuario = True
                     Case "Buscar"
                         EstadoNuevo2()
-                        Usuarios.BuscarUsuario()
                         Usuarios.newUser = False
+                        Usuarios.BuscarUsuario()
                         NuevoUsuario = False
                     Case "Cancelar"
                         EstadoInicio2()

@@ -1,6 +1,6 @@
 Public Class usrRoles
     'Objetos DT
-    Private Roles() As wsLanbeto.Rol
+    Private Roles() As wsLanbeto.Rol = {}
     Private RolActivo As wsLanbeto.Rol
     Private Permisos() As wsLanbeto.Permiso
     Private Reportes() As wsLanbeto.Reportes
@@ -291,11 +291,8 @@ Public Class usrRoles
 
         Else
             Try
-                ' ModificaRol runs before the deactivation check. When DesactivarRol is False, the
-                ' name and description have already been sent, and the early exit skips
-                ' permissions, reports and the reload.
-                ws.ModificaRol(RolActivo)
-
+                ' The deactivation check runs first. When DesactivarRol is False, the early exit
+                ' sends nothing and skips the reload.
                 If chkActivo.Checked = False Then
                     If DesactivarRol = False Then
                         MsgBox("Usted No tiene permisos para desactivar un Rol", MsgBoxStyle.Information, "Permisos")
@@ -305,6 +302,7 @@ Public Class usrRoles
                     End If
 
                 End If
+                ws.ModificaRol(RolActivo)
                 ws.Actualiza_Permisos(ObtPermisos(RolActivo.LlaveRol))
                 ' When no report is checked, BorrarPermisosReportes removes the role's report
                 ' access instead of an empty array being sent.
@@ -344,6 +342,8 @@ Public Class usrRoles
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         Wait.Cerrar()
+        ' A failed load keeps the roles loaded before, if any.
+        If e.Error IsNot Nothing Then RaiseEvent Mensaje("Hubo un error al cargar los roles, revise el log", e.Error.Message)
 
     End Sub
 

@@ -18,8 +18,8 @@ Public Class usrUsuario
     Public newUser As Boolean
     Private Roles() As wsLanbeto.Rol
     Public Sub NuevoUsuario()
-        Call Seleccionar(0)
         newUser = True
+        Call Seleccionar(0)
     End Sub
     Public Sub BuscarUsuario()
         Dim FiltrosUsuarios As New List(Of String)
@@ -135,6 +135,8 @@ Public Class usrUsuario
             txtLetra.Text = UsuarioIUG.LetraFolio
             CheckBox1.Checked = UsuarioIUG.TodasLetras
             txtZona.Text = CStr(UsuarioIUG.Zona)
+        Else
+            Call Limpiar()
         End If
         Call Configura()
     End Sub
@@ -145,26 +147,24 @@ Public Class usrUsuario
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        Wait.Cerrar()
+        Call Cerrar(e)
     End Sub
 
     Private Sub Configura()
-        If newUser = False Then
-            txtNombre.Enabled = ModGlobal.ModificarDatosPersonales
-            txtApellidoM.Enabled = ModGlobal.ModificarDatosPersonales
-            txtApellidoP.Enabled = ModGlobal.ModificarDatosPersonales
-            txtPassword.Enabled = ModGlobal.ModificarPassword
-            cmbRol.Enabled = ModGlobal.ModificarRolUsuario
-            tPermisos.Enabled = ModGlobal.ModificarPermisosGenerales
-            tReportes.Enabled = ModGlobal.ModificarPermisosReportes
-            tEspeciales.Enabled = ModGlobal.ModificarPermisosEspeciales
-            testaciones.Enabled = ModGlobal.ModificarPermisosEstaciones
-            btnSeleccionar.Enabled = ModGlobal.ModificarFoto
-            txtCorreo.Enabled = ModGlobal.ModificarCorreo
-            txtLetra.Enabled = ModGlobal.ModificarDatosOpcionales
-            txtZona.Enabled = ModGlobal.ModificarDatosOpcionales
-            CheckBox1.Enabled = ModGlobal.ModificarDatosOpcionales
-        End If
+        txtNombre.Enabled = newUser Or ModGlobal.ModificarDatosPersonales
+        txtApellidoM.Enabled = newUser Or ModGlobal.ModificarDatosPersonales
+        txtApellidoP.Enabled = newUser Or ModGlobal.ModificarDatosPersonales
+        txtPassword.Enabled = newUser Or ModGlobal.ModificarPassword
+        cmbRol.Enabled = newUser Or ModGlobal.ModificarRolUsuario
+        tPermisos.Enabled = newUser Or ModGlobal.ModificarPermisosGenerales
+        tReportes.Enabled = newUser Or ModGlobal.ModificarPermisosReportes
+        tEspeciales.Enabled = newUser Or ModGlobal.ModificarPermisosEspeciales
+        testaciones.Enabled = newUser Or ModGlobal.ModificarPermisosEstaciones
+        btnSeleccionar.Enabled = newUser Or ModGlobal.ModificarFoto
+        txtCorreo.Enabled = newUser Or ModGlobal.ModificarCorreo
+        txtLetra.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
+        txtZona.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
+        CheckBox1.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
 
     End Sub
     Private Sub ObtenerComboRoles()
@@ -390,6 +390,11 @@ Public Class usrUsuario
 
     Private Sub EstacionesPermisos()
         ValidaCheck = False
+        For Each ntesta As TreeNode In testaciones.Nodes
+            For Each nEstacion As TreeNode In ntesta.Nodes
+                nEstacion.Checked = False
+            Next
+        Next
         For Each Estacion As wsFactura.Estacion In EstacionesT
             For Each ntesta As TreeNode In testaciones.Nodes
                 For Each nEstacion As TreeNode In ntesta.Nodes
@@ -717,7 +722,17 @@ Public Class usrUsuario
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
-        Wait.Cerrar()
+        Call Cerrar(e)
+    End Sub
+
+    ' The wait form closes with OK only when the worker's service calls all answered.
+    Private Sub Cerrar(ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error Is Nothing Then
+            Wait.Cerrar()
+        Else
+            RaiseEvent Mensaje("Existio un error al cargar los datos, revise el archivo log", e.Error.Message)
+            Wait.DialogResult = Windows.Forms.DialogResult.Cancel
+        End If
     End Sub
 
     ' Redimensiona una imagen

@@ -225,19 +225,38 @@ Public Class Pruebas
                      ElegirEnBusqueda("Temporal", 0, "Nombre", nombre)
                      Pulsar(f, "Buscar")
                      r.chkActivo.Checked = False
+                     r.txtDescripcion.Text = "Cambiada por " & login
                      ResponderMensaje(mensaje)
                      Pulsar(f, "Guardar")
                      f.Close()
                  End Sub)
-            Dim activo As Boolean = ws.ObtenerRoles().Single(Function(x) x.LlaveRol = llave).Activo
+            Dim rol As wsLanbeto.Rol = ws.ObtenerRoles().Single(Function(x) x.LlaveRol = llave)
             If login = "operador" Then
+                ' Refused: nothing of the role is saved.
                 Assert.Equal("Permisos", mensaje.FirstOrDefault())
-                Assert.True(activo)
+                Assert.Equal({True, "De prueba"}, {rol.Activo, rol.Descripcion})
             Else
                 Assert.Empty(mensaje)
-                Assert.False(activo)
+                Assert.Equal({False, "Cambiada por admin"}, {rol.Activo, rol.Descripcion})
             End If
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Roles_GuardarSoloConUnRolNuevoOConEditarRol()
+        EnUI(Sub()
+                 Dim f As frmPrincipal = Iniciar("operador")
+                 AgregarRol = True
+                 EditarRol = False
+                 Pulsar(f, "Roles")
+                 Pulsar(f, "Nuevo")
+                 Assert.Equal({"Cancelar", "Guardar"}, Botones(f))
+                 Pulsar(f, "Cancelar")
+                 ElegirEnBusqueda("Oper", 0, "Nombre", "Operadores")
+                 Pulsar(f, "Buscar")
+                 Assert.Equal({"Cancelar"}, Botones(f))
+                 f.Close()
+             End Sub)
     End Sub
 
     <Fact>
@@ -317,8 +336,24 @@ Public Class Pruebas
                  Hijo(Nodo(u.tEspeciales, "Facturacion"), "Cancelar Facturas").Checked = True
                  Assert.False(Hijo(Nodo(u.tEspeciales, "Security"), "Desactivar Rol").Checked)
                  u.txtCorreo.Text = "oscar@empresa.mx"
+                 AgregarUsuario = True
                  Pulsar(f, "Guardar")
                  Assert.Equal("Se guardo el usuario correctamente", Estado(f))
+                 ' A new user is filled in whole, whatever the fields of the user seen before.
+                 Pulsar(f, "Nuevo")
+                 Assert.Equal({True, True, True, True}, {u.txtPassword.Enabled, u.cmbRol.Enabled, u.tPermisos.Enabled, u.testaciones.Enabled})
+                 ' A refused save keeps the form; the user then chosen gets only his own stations and fields.
+                 u.cmbRol.SelectedValue = 1
+                 Dim sur As TreeNode = Nodo(u.testaciones, "Zona Sur")
+                 sur.Checked = True
+                 Clic(sur)
+                 Dim mensaje As New List(Of String)
+                 ResponderMensaje(mensaje)
+                 Pulsar(f, "Guardar")
+                 Assert.Equal("Usuario", mensaje.FirstOrDefault())
+                 ElegirEnBusqueda("Oscar", 1, "Usuario", "operador")
+                 Pulsar(f, "Buscar")
+                 Assert.Equal({False, False}, {Nodo(u.testaciones, "Zona Sur").Nodes(0).Checked, u.txtPassword.Enabled})
                  f.Close()
              End Sub)
         Dim usuario As wsLanbeto.Usuario = ws.BuscarUsuario(0, "operador").First(Function(x) x.Usuario1 = "operador")
@@ -373,12 +408,26 @@ Public Class Pruebas
                  Dim fila As DataGridViewRow = g.Rows(g.NewRowIndex)
                  Escribir(fila.Cells(0), CStr(nuevo))
                  Escribir(fila.Cells(1), "Anular Vales")
+                 ' A second one with no description.
+                 fila = g.Rows(g.NewRowIndex)
+                 Escribir(fila.Cells(0), CStr(nuevo + 1))
+                 g.CurrentCell = fila.Cells(1)
                  g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+                 ' A module typed without Enter doesn't take the rows shown.
+                 t.txtModuloConfig.Text = "Inventarios"
+                 Pulsar(f, "Guardar")
+                 Assert.Equal("Datos Guardados Correctamente", Estado(f))
+                 ' Loaded again, the types are saved again as they are.
+                 t.txtModuloConfig.Text = "Facturacion"
+                 Tecla(t.txtModuloConfig, Keys.Enter)
+                 f.Mensaje("")
                  Pulsar(f, "Guardar")
                  Assert.Equal("Datos Guardados Correctamente", Estado(f))
                  f.Close()
              End Sub)
-        Assert.Equal("Anular Vales", ws.ObtenerTiposPermisosEspeciales("Facturacion").Single(Function(t) t.ID = nuevo).Descripcion)
+        Dim tipos() As wsLanbeto.TipoPermisoEspecial = ws.ObtenerTiposPermisosEspeciales("Facturacion")
+        Assert.Equal({"Anular Vales", ""}, {tipos.Single(Function(t) t.ID = nuevo).Descripcion, tipos.Single(Function(t) t.ID = nuevo + 1).Descripcion})
+        Assert.Empty(ws.ObtenerTiposPermisosEspeciales("Inventarios"))
     End Sub
 
     <Fact>
@@ -440,6 +489,32 @@ Public Class Pruebas
 
     Private Shared Sub VerEstacionSur()
         AlAbrir("admin", Sub(f) Assert.Equal("Estacion Sur", Controles(Of ctrConfiguracion)(f).Single().lstEstaciones.Text))
+    End Sub
+
+    <Fact>
+    Public Sub UnErrorDelServicioAlCargar_SeAvisaYLaPantallaSigue()
+        ' A service that has the user but not the roles.
+        Dim servidor As New Servicios.Servidor(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SinRoles.xml"))
+        servidor.Iniciar(8742)
+        Dim original As String = ws.Url
+        ws.Url = "http://localhost:8742/wsLanbeTo.asmx"
+        Try
+            EnUI(Sub()
+                     Dim f As frmPrincipal = Iniciar("admin")
+                     Assert.Equal("Hubo un error al cargar los roles, revise el log", Estado(f))
+                     Pulsar(f, "Nuevo")
+                     Assert.Equal({"Cancelar", "Guardar"}, Botones(f))
+                     Pulsar(f, "Usuarios")
+                     Assert.Equal("Existio un error al cargar los datos, revise el archivo log", Estado(f))
+                     ' The service stops answering while a user is loaded: the form is left empty.
+                     ws.Url = "http://localhost:1/wsLanbeTo.asmx"
+                     Pulsar(f, "Nuevo")
+                     Assert.Null(Controles(Of usrUsuario)(f).Single().picFoto.Image)
+                     f.Close()
+                 End Sub)
+        Finally
+            ws.Url = original
+        End Try
     End Sub
 
     <Fact>
