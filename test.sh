@@ -10,15 +10,15 @@ dotnet build SIO8Seguridad.slnx -c Debug -v q -nologo || exit 1
 PKG=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 mono stubs/Servicios/bin/Debug/net48/Servicios.exe > stubs/Servicios/bin/Servicios.log 2>&1 &
 SERVICIOS=$!
-# Xvfb on the first free display, used once it answers (xvfb-run's cookie and ready signal
-# were seen to leave the display unopenable on a first run)
-PANTALLA=99
-while [ -e /tmp/.X$PANTALLA-lock ] || [ -e /tmp/.X11-unix/X$PANTALLA ]; do PANTALLA=$((PANTALLA + 1)); done
-Xvfb :$PANTALLA -screen 0 1280x1024x24 -nolisten tcp > /dev/null 2>&1 &
+# Xvfb picks a free display itself and writes its number once it is ready (a display number
+# chosen here from /tmp was seen in use by another server that then went away)
+rm -f tests/pantalla.txt
+Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3> tests/pantalla.txt > tests/xvfb.log 2>&1 &
 XVFB=$!
 trap 'kill $SERVICIOS $XVFB 2>/dev/null; wait $XVFB 2>/dev/null' EXIT
-export DISPLAY=:$PANTALLA
-for i in $(seq 1 150); do xdpyinfo > /dev/null 2>&1 && break; sleep 0.2; done
+for i in $(seq 1 150); do [ -s tests/pantalla.txt ] && break; sleep 0.2; done
+export DISPLAY=:$(tr -d '[:space:]' < tests/pantalla.txt)
+xdpyinfo > /dev/null 2>&1 || { cat tests/xvfb.log; echo "Xvfb did not start on $DISPLAY"; echo "0 passed, 1 failed"; exit 1; }
 for i in $(seq 1 50); do curl -s -o /dev/null http://localhost:8731/ && break; sleep 0.2; done
 export MONO_IOMAP=all
 mono "$PKG/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
