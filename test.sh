@@ -11,9 +11,9 @@ PKG=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 mono stubs/Servicios/bin/Debug/net48/Servicios.exe > stubs/Servicios/bin/Servicios.log 2>&1 &
 SERVICIOS=$!
 # Xvfb picks a free display itself and writes its number once it is ready (a display number
-# chosen here from /tmp was seen in use by another server that then went away)
+# chosen here from /tmp was seen in use by a server whose lock file lay elsewhere)
 rm -f tests/pantalla.txt
-Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3> tests/pantalla.txt > tests/xvfb.log 2>&1 &
+Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp -noreset 3> tests/pantalla.txt > tests/xvfb.log 2>&1 &
 XVFB=$!
 trap 'kill $SERVICIOS $XVFB 2>/dev/null; wait $XVFB 2>/dev/null' EXIT
 for i in $(seq 1 150); do [ -s tests/pantalla.txt ] && break; sleep 0.2; done
