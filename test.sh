@@ -11,7 +11,7 @@ PKG=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 mono stubs/Servicios/bin/Debug/net48/Servicios.exe > stubs/Servicios/bin/Servicios.log 2>&1 &
 SERVICIOS=$!
 # Xvfb picks a free display itself and writes its number once it is ready (a display number
-# chosen here from /tmp was seen in use by a server whose lock file lay elsewhere)
+# chosen here from /tmp once answered, yet Mono then could not open it)
 rm -f tests/pantalla.txt
 Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp -noreset 3> tests/pantalla.txt > tests/xvfb.log 2>&1 &
 XVFB=$!
