@@ -21,9 +21,7 @@ Public Class usrRoles
         Wait.Texto = "Cargando Roles..."
         Wait.StartPosition = FormStartPosition.CenterParent
         BackgroundWorker1.RunWorkerAsync()
-        Dim Result As DialogResult = Wait.ShowDialog()
-        If Result = Windows.Forms.DialogResult.OK Then
-        End If
+        Wait.ShowDialog()
         ' The editor is cleared after each load, so after Guardar the form is left empty.
         Limpiar()
     End Sub
@@ -72,12 +70,12 @@ Public Class usrRoles
         tPermisos.Nodes.Clear()
 
         For Each row As wsLanbeto.Permiso In Permisos
-            Dim bandera As Boolean = False
+            Dim Existe As Boolean = False
             ' A module key seen again adds another five children to the existing node. The parent
             ' icon is only set from the first row of each module.
             For Each nodo As TreeNode In tPermisos.Nodes
                 If nodo.Name = row.LlaveModulo Then
-                    bandera = True
+                    Existe = True
                     Dim Ver, Consultar, Agregar, Modificar, Eliminar As TreeNode
 
                     Dim newNode As New TreeNode
@@ -132,7 +130,7 @@ Public Class usrRoles
                     Exit For
                 End If
             Next
-            If Not bandera Then
+            If Not Existe Then
                 Dim newNode As New TreeNode
                 newNode.Name = row.LlaveModulo
                 newNode.Text = row.NombreModulo
@@ -214,26 +212,25 @@ Public Class usrRoles
         tReportes.Nodes.Clear()
 
         For Each row As wsLanbeto.Reportes In Reportes
-            Dim bandera As Boolean = False
+            Dim Existe As Boolean = False
             For Each nodo As TreeNode In tReportes.Nodes
                 ' A repeated IdReporte updates the existing node, so the last row's name and
                 ' Activo win.
                 If nodo.Name = row.IdReporte Then
-                    bandera = True
+                    Existe = True
                     nodo.Text = row.NombreReporte
                     nodo.Checked = row.Activo
 
                     Exit For
                 End If
             Next
-            If Not bandera Then
+            If Not Existe Then
                 Dim newNode As New TreeNode
                 newNode.Name = row.IdReporte
                 newNode.Text = row.NombreReporte
                 newNode.Checked = row.Activo
 
-                Dim nodo As TreeNode = newNode
-                tReportes.Nodes.Add(nodo)
+                tReportes.Nodes.Add(newNode)
             End If
         Next
     End Sub

@@ -63,12 +63,12 @@ Partial Class usrUsuario
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.tEspeciales = New System.Windows.Forms.TreeView()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.testaciones = New System.Windows.Forms.TreeView()
+        Me.tEstaciones = New System.Windows.Forms.TreeView()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.BackgroundWorker2 = New System.ComponentModel.BackgroundWorker()
         Me.OFD = New System.Windows.Forms.OpenFileDialog()
         Me.picFoto = New System.Windows.Forms.PictureBox()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.chkTodasLetras = New System.Windows.Forms.CheckBox()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.TableLayoutPanel2.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -116,7 +116,7 @@ Partial Class usrUsuario
         Me.TableLayoutPanel1.Controls.Add(Me.txtZona, 1, 15)
         Me.TableLayoutPanel1.Controls.Add(Me.Label17, 0, 16)
         Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel2, 0, 18)
-        Me.TableLayoutPanel1.Controls.Add(Me.CheckBox1, 2, 14)
+        Me.TableLayoutPanel1.Controls.Add(Me.chkTodasLetras, 2, 14)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
@@ -570,7 +570,7 @@ Partial Class usrUsuario
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.testaciones)
+        Me.GroupBox1.Controls.Add(Me.tEstaciones)
         Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox1.Font = New System.Drawing.Font("Arial Narrow", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.ForeColor = System.Drawing.Color.SteelBlue
@@ -581,15 +581,15 @@ Partial Class usrUsuario
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Estaciones"
         '
-        'testaciones
+        'tEstaciones
         '
-        Me.testaciones.CheckBoxes = True
-        Me.testaciones.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.testaciones.Font = New System.Drawing.Font("Arial Narrow", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.testaciones.Location = New System.Drawing.Point(3, 22)
-        Me.testaciones.Name = "testaciones"
-        Me.testaciones.Size = New System.Drawing.Size(76, 108)
-        Me.testaciones.TabIndex = 2
+        Me.tEstaciones.CheckBoxes = True
+        Me.tEstaciones.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tEstaciones.Font = New System.Drawing.Font("Arial Narrow", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tEstaciones.Location = New System.Drawing.Point(3, 22)
+        Me.tEstaciones.Name = "tEstaciones"
+        Me.tEstaciones.Size = New System.Drawing.Size(76, 108)
+        Me.tEstaciones.TabIndex = 2
         '
         'BackgroundWorker2
         '
@@ -612,18 +612,18 @@ Partial Class usrUsuario
         Me.picFoto.TabIndex = 20
         Me.picFoto.TabStop = False
         '
-        'CheckBox1
+        'chkTodasLetras
         '
-        Me.CheckBox1.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Font = New System.Drawing.Font("Arial Narrow", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox1.ForeColor = System.Drawing.Color.SteelBlue
-        Me.CheckBox1.Location = New System.Drawing.Point(348, 362)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(130, 24)
-        Me.CheckBox1.TabIndex = 34
-        Me.CheckBox1.Text = "Todas las Letras"
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.chkTodasLetras.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.chkTodasLetras.AutoSize = True
+        Me.chkTodasLetras.Font = New System.Drawing.Font("Arial Narrow", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkTodasLetras.ForeColor = System.Drawing.Color.SteelBlue
+        Me.chkTodasLetras.Location = New System.Drawing.Point(348, 362)
+        Me.chkTodasLetras.Name = "chkTodasLetras"
+        Me.chkTodasLetras.Size = New System.Drawing.Size(130, 24)
+        Me.chkTodasLetras.TabIndex = 34
+        Me.chkTodasLetras.Text = "Todas las Letras"
+        Me.chkTodasLetras.UseVisualStyleBackColor = True
         '
         'usrUsuario
         '
@@ -684,10 +684,10 @@ Partial Class usrUsuario
     Friend WithEvents tPermisos As System.Windows.Forms.TreeView
     Friend WithEvents tEspeciales As System.Windows.Forms.TreeView
     Friend WithEvents tReportes As System.Windows.Forms.TreeView
-    Friend WithEvents testaciones As System.Windows.Forms.TreeView
+    Friend WithEvents tEstaciones As System.Windows.Forms.TreeView
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
     Friend WithEvents OFD As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkTodasLetras As System.Windows.Forms.CheckBox
 
 End Class

@@ -11,7 +11,7 @@ Public Class usrUsuario
     Private UsuarioIUG As wsFactura.DatosUsuarioIUG
     Private Especiales As New List(Of TreeNode)
 
-    Private EstacionesT() As wsFactura.Estacion
+    Private EstacionesUsuario() As wsFactura.Estacion
     Private Wait As New frmWait
     Public Event Busqueda(ByVal Obj As Object, ByVal Filtros As List(Of String), ByVal CampoRetorno As String, ByVal Tipo As Integer, ByVal ColumnaEsconder As String)
     Public Event Mensaje(ByVal str As String, ByVal log As String)
@@ -46,9 +46,9 @@ Public Class usrUsuario
         tReportes.Nodes.Clear()
         tEspeciales.Nodes.Clear()
 
-        For Each ntesta As TreeNode In testaciones.Nodes
-            ntesta.Checked = False
-            For Each nEstacion As TreeNode In ntesta.Nodes
+        For Each nZona As TreeNode In tEstaciones.Nodes
+            nZona.Checked = False
+            For Each nEstacion As TreeNode In nZona.Nodes
                 nEstacion.Checked = False
             Next
         Next
@@ -133,7 +133,7 @@ Public Class usrUsuario
             Call FinalizaPermisosEspeciales()
             Call EstacionesPermisos()
             txtLetra.Text = UsuarioIUG.LetraFolio
-            CheckBox1.Checked = UsuarioIUG.TodasLetras
+            chkTodasLetras.Checked = UsuarioIUG.TodasLetras
             txtZona.Text = CStr(UsuarioIUG.Zona)
         Else
             Call Limpiar()
@@ -159,12 +159,12 @@ Public Class usrUsuario
         tPermisos.Enabled = newUser Or ModGlobal.ModificarPermisosGenerales
         tReportes.Enabled = newUser Or ModGlobal.ModificarPermisosReportes
         tEspeciales.Enabled = newUser Or ModGlobal.ModificarPermisosEspeciales
-        testaciones.Enabled = newUser Or ModGlobal.ModificarPermisosEstaciones
+        tEstaciones.Enabled = newUser Or ModGlobal.ModificarPermisosEstaciones
         btnSeleccionar.Enabled = newUser Or ModGlobal.ModificarFoto
         txtCorreo.Enabled = newUser Or ModGlobal.ModificarCorreo
         txtLetra.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
         txtZona.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
-        CheckBox1.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
+        chkTodasLetras.Enabled = newUser Or ModGlobal.ModificarDatosOpcionales
 
     End Sub
     Private Sub ObtenerComboRoles()
@@ -187,12 +187,12 @@ Public Class usrUsuario
         tPermisos.Nodes.Clear()
 
         For Each P As wsLanbeto.Permiso In Me.Permisos
-            Dim tInterna As Boolean = False
+            Dim Existe As Boolean = False
             For Each NodoC As TreeNode In tPermisos.Nodes
                 If NodoC.Name = P.LlaveModulo Then
 
 
-                    tInterna = True
+                    Existe = True
 
 
                     Dim N1 As New TreeNode
@@ -236,7 +236,7 @@ Public Class usrUsuario
                 End If
             Next
 
-            If tInterna = False Then
+            If Existe = False Then
                 Dim Nodo As New TreeNode
                 Nodo.Name = P.LlaveModulo
                 Nodo.Text = P.NombreModulo
@@ -308,11 +308,11 @@ Public Class usrUsuario
         tReportes.Nodes.Clear()
 
         For Each R As wsLanbeto.Reportes In Me.Reportes
-            Dim tInterna As Boolean = False
+            Dim Existe As Boolean = False
             For Each NodoC As TreeNode In tReportes.Nodes
                 If NodoC.Name = R.IdReporte Then
 
-                    tInterna = True
+                    Existe = True
                     NodoC.Text = R.NombreReporte
                     NodoC.Checked = R.Activo
 
@@ -320,7 +320,7 @@ Public Class usrUsuario
                 End If
             Next
 
-            If tInterna = False Then
+            If Existe = False Then
                 Dim Nodo As New TreeNode
                 Nodo.Name = R.IdReporte
                 Nodo.Text = R.NombreReporte
@@ -352,8 +352,7 @@ Public Class usrUsuario
         Next
         If Usuario Is Nothing = False Then
             For Each NodoC As TreeNode In Especiales
-                Dim P As New wsLanbeto.PermisosEspeciales
-                P = ws.ObtenerPermisosEspeciales(NodoC.Text, Usuario)
+                Dim P As wsLanbeto.PermisosEspeciales = ws.ObtenerPermisosEspeciales(NodoC.Text, Usuario)
 
                 For Each Pt As wsLanbeto.TipoPermiso In P.Permisos
                     For Each Nodo As TreeNode In NodoC.Nodes
@@ -365,13 +364,13 @@ Public Class usrUsuario
 
         For Each NodoC As TreeNode In Especiales
 
-            Dim t As Boolean = True
+            Dim Igual As Boolean = True
             If NodoC.Nodes.Count > 0 Then
                 Dim ValorN As Boolean = NodoC.Nodes(0).Checked
                 For Each NodoH As TreeNode In NodoC.Nodes
-                    If NodoH.Checked <> NodoC.Nodes(0).Checked Then t = False
+                    If NodoH.Checked <> NodoC.Nodes(0).Checked Then Igual = False
                 Next
-                If t = True Then
+                If Igual = True Then
                     NodoC.Checked = ValorN
                 Else
                     NodoC.Checked = False
@@ -390,31 +389,31 @@ Public Class usrUsuario
 
     Private Sub EstacionesPermisos()
         ValidaCheck = False
-        For Each ntesta As TreeNode In testaciones.Nodes
-            For Each nEstacion As TreeNode In ntesta.Nodes
+        For Each nZona As TreeNode In tEstaciones.Nodes
+            For Each nEstacion As TreeNode In nZona.Nodes
                 nEstacion.Checked = False
             Next
         Next
-        For Each Estacion As wsFactura.Estacion In EstacionesT
-            For Each ntesta As TreeNode In testaciones.Nodes
-                For Each nEstacion As TreeNode In ntesta.Nodes
+        For Each Estacion As wsFactura.Estacion In EstacionesUsuario
+            For Each nZona As TreeNode In tEstaciones.Nodes
+                For Each nEstacion As TreeNode In nZona.Nodes
                     If nEstacion.Name = Estacion.NoEstacion Then nEstacion.Checked = True
                 Next
             Next
         Next
 
-        For Each ntesta As TreeNode In testaciones.Nodes
+        For Each nZona As TreeNode In tEstaciones.Nodes
 
-            Dim t As Boolean = True
-            If ntesta.Nodes.Count > 0 Then
-                Dim ValorN As Boolean = ntesta.Nodes(0).Checked
-                For Each NodoH As TreeNode In ntesta.Nodes
-                    If NodoH.Checked <> ntesta.Nodes(0).Checked Then t = False
+            Dim Igual As Boolean = True
+            If nZona.Nodes.Count > 0 Then
+                Dim ValorN As Boolean = nZona.Nodes(0).Checked
+                For Each NodoH As TreeNode In nZona.Nodes
+                    If NodoH.Checked <> nZona.Nodes(0).Checked Then Igual = False
                 Next
-                If t = True Then
-                    ntesta.Checked = ValorN
+                If Igual = True Then
+                    nZona.Checked = ValorN
                 Else
-                    ntesta.Checked = False
+                    nZona.Checked = False
                 End If
             End If
         Next
@@ -433,18 +432,18 @@ Public Class usrUsuario
             Next
         End If
         If e.Node.Parent Is Nothing = False Then
-            Dim t As Boolean = True
+            Dim Igual As Boolean = True
             Dim ValorN As Integer = e.Node.Parent.Nodes(0).ImageIndex
             For Each h As TreeNode In e.Node.Parent.Nodes
                 If h.ImageIndex <> ValorN Then
                     e.Node.Parent.ImageIndex = 2
                     e.Node.Parent.StateImageIndex = 2
                     e.Node.Parent.SelectedImageIndex = 2
-                    t = False
+                    Igual = False
                 End If
             Next
 
-            If t = True Then
+            If Igual = True Then
                 e.Node.Parent.ImageIndex = ValorN
                 e.Node.Parent.StateImageIndex = ValorN
                 e.Node.Parent.SelectedImageIndex = ValorN
@@ -524,8 +523,8 @@ Public Class usrUsuario
 
                 Try
                     llave = ws.CrearUsuario(Me.UsuarioActivo)
-                Catch ex4 As Exception
-                    RaiseEvent Mensaje("El usuario ya existe", ex4.Message)
+                Catch ex As Exception
+                    RaiseEvent Mensaje("El usuario ya existe", ex.Message)
                     Exit Sub
                 End Try
 
@@ -544,7 +543,7 @@ Public Class usrUsuario
                     Call Me.GuardarPermisos(UsuarioActivo.Usuario1)
                     Call Me.GuardarEstaciones(UsuarioActivo.Usuario1)
                     If txtLetra.Text <> "" Then
-                        wsf.AgregarUsuarioIUG(UsuarioActivo.Usuario1, UsuarioActivo.Nombre, txtLetra.Text, CheckBox1.Checked, txtZona.Text)
+                        wsf.AgregarUsuarioIUG(UsuarioActivo.Usuario1, UsuarioActivo.Nombre, txtLetra.Text, chkTodasLetras.Checked, txtZona.Text)
                     End If
 
                 Else
@@ -573,7 +572,7 @@ Public Class usrUsuario
                 Call Me.GuardarPermisos(UsuarioActivo.Usuario1)
                 Call Me.GuardarEstaciones(UsuarioActivo.Usuario1)
                 If txtLetra.Text <> "" Then
-                    wsf.AgregarUsuarioIUG(UsuarioActivo.Usuario1, UsuarioActivo.Nombre, txtLetra.Text, CheckBox1.Checked, txtZona.Text)
+                    wsf.AgregarUsuarioIUG(UsuarioActivo.Usuario1, UsuarioActivo.Nombre, txtLetra.Text, chkTodasLetras.Checked, txtZona.Text)
                 End If
                 RaiseEvent Mensaje("Se guardo el usuario correctamente", "")
                 Call Me.Limpiar()
@@ -606,17 +605,17 @@ Public Class usrUsuario
 
     Private Sub GuardarEstaciones(ByVal Usuario As String)
         wsf.QuitarPermisoEstacion(Usuario)
-        Dim d As New List(Of Integer)
-        For Each ntesta As TreeNode In testaciones.Nodes
-            For Each nEstacion As TreeNode In ntesta.Nodes
-                If nEstacion.Checked Then d.Add(nEstacion.Name)
+        Dim Seleccionadas As New List(Of Integer)
+        For Each nZona As TreeNode In tEstaciones.Nodes
+            For Each nEstacion As TreeNode In nZona.Nodes
+                If nEstacion.Checked Then Seleccionadas.Add(nEstacion.Name)
             Next
         Next
-        wsf.AgregaPermisoEstacion(Usuario, d.ToArray)
+        wsf.AgregaPermisoEstacion(Usuario, Seleccionadas.ToArray)
     End Sub
 
     Private Sub ObtenerEstaciones()
-        testaciones.Nodes.Clear()
+        tEstaciones.Nodes.Clear()
 
         For Each Estacion As wsFactura.Estacion In estaciones
             Dim nodoHijo As New TreeNode
@@ -630,9 +629,9 @@ Public Class usrUsuario
     Private Function NodoPadre(ByVal ID As String, ByVal nombre As String) As TreeNode
         Dim n As New TreeNode
 
-        For Each ntesta As TreeNode In testaciones.Nodes
-            If ntesta.Name = ID Then
-                n = ntesta
+        For Each nZona As TreeNode In tEstaciones.Nodes
+            If nZona.Name = ID Then
+                n = nZona
                 Exit For
             End If
         Next
@@ -640,7 +639,7 @@ Public Class usrUsuario
         If n.Name <> ID Then
             n.Name = ID
             n.Text = nombre
-            testaciones.Nodes.Add(n)
+            tEstaciones.Nodes.Add(n)
         End If
 
         Return n
@@ -648,7 +647,7 @@ Public Class usrUsuario
     Private ValidaCheck As Boolean
     Private Check As Boolean
     Private Siguiente As Boolean
-    Private Sub tEspeciales_BeforeCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tEspeciales.BeforeCheck, testaciones.BeforeCheck
+    Private Sub tEspeciales_BeforeCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tEspeciales.BeforeCheck, tEstaciones.BeforeCheck
         If ValidaCheck Then
             If e.Node.Parent Is Nothing Then
                 If e.Node.Text = "Security" Then
@@ -669,7 +668,7 @@ Public Class usrUsuario
         End If
     End Sub
 
-    Private Sub testaciones_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles testaciones.NodeMouseClick, tEspeciales.NodeMouseClick
+    Private Sub tEstaciones_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles tEstaciones.NodeMouseClick, tEspeciales.NodeMouseClick
         If Check Then
             If e.Node.Nodes.Count > 0 Then
                 For Each n As TreeNode In e.Node.Nodes
@@ -677,12 +676,12 @@ Public Class usrUsuario
                 Next
             End If
             If e.Node.Parent Is Nothing = False Then
-                Dim t As Boolean = True
+                Dim Igual As Boolean = True
                 Dim ValorN As Boolean = e.Node.Parent.Nodes(0).Checked
                 For Each h As TreeNode In e.Node.Parent.Nodes
-                    If h.Checked <> ValorN Then t = False
+                    If h.Checked <> ValorN Then Igual = False
                 Next
-                If t = True Then
+                If Igual = True Then
                     e.Node.Parent.Checked = ValorN
                 Else
                     e.Node.Parent.Checked = False
@@ -704,10 +703,10 @@ Public Class usrUsuario
         End While
         ObtienePermisosEspeciales(UsuarioActivo.Usuario1)
         If UsuarioActivo.Usuario1 Is Nothing = True Then
-            EstacionesT = wsf.ListaEstaciones_Desktop("")
+            EstacionesUsuario = wsf.ListaEstaciones_Desktop("")
             UsuarioIUG = New wsFactura.DatosUsuarioIUG
         Else
-            EstacionesT = wsf.ListaEstaciones_Desktop(UsuarioActivo.Usuario1)
+            EstacionesUsuario = wsf.ListaEstaciones_Desktop(UsuarioActivo.Usuario1)
             UsuarioIUG = wsf.ObtenerUsuarioIUG(UsuarioActivo.Usuario1)
         End If
 
@@ -747,8 +746,6 @@ Public Class usrUsuario
             ancho = CInt((imagen.Width * alto) / imagen.Height)
         End If
 
-        Dim imagenDestino As Image = imagen
-
         'Imagen que se va a devolver 
         Dim bmp As New Bitmap(ancho, alto, Imaging.PixelFormat.Format24bppRgb)
         bmp.SetResolution(72, 72)
@@ -758,11 +755,10 @@ Public Class usrUsuario
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
         g.PixelOffsetMode = Drawing2D.PixelOffsetMode.HighQuality
-        g.DrawImage(imagenDestino, New Rectangle(0, 0, ancho, alto), 0, 0, imagen.Width, imagen.Height, GraphicsUnit.Pixel)
+        g.DrawImage(imagen, New Rectangle(0, 0, ancho, alto), 0, 0, imagen.Width, imagen.Height, GraphicsUnit.Pixel)
         Dim buffer As New System.IO.MemoryStream
         bmp.Save(buffer, System.Drawing.Imaging.ImageFormat.Jpeg)
         imagen.Dispose()
-        imagenDestino.Dispose()
         bmp.Dispose()
         g.Dispose()
 
@@ -772,7 +768,7 @@ Public Class usrUsuario
     Private Function ValidaFoto() As Boolean
         If picFoto.Image Is Nothing Then Return False Else Return True
     End Function
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeleccionar.Click
+    Private Sub btnSeleccionar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeleccionar.Click
         OFD.Filter = "PNG|*.png|JPG|*.jpg|JPEG|*.jpeg|BMP|*.bmp|Todos los Archivos|*.*"
         If OFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
             picFoto.Image = Redimensionar(New Bitmap(OFD.FileName), 155, 171)

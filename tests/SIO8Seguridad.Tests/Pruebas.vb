@@ -281,13 +281,13 @@ Public Class Pruebas
                  u.txtCorreo.Text = "nora@empresa.mx"
                  u.txtLetra.Text = "C"
                  u.txtZona.Text = "2"
-                 u.CheckBox1.Checked = True
+                 u.chkTodasLetras.Checked = True
                  u.picFoto.Image = u.Redimensionar(New Bitmap(archivo), 155, 171)
                  DobleClic(Nodo(u.tPermisos, "Inventarios"))
                  Nodo(u.tReportes, "Ventas por Estacion").Checked = True
                  Hijo(Nodo(u.tEspeciales, "Facturacion"), "Cancelar Facturas").Checked = True
                  Hijo(Nodo(u.tEspeciales, "Security"), "Acceso a Roles").Checked = True
-                 Dim sur As TreeNode = Nodo(u.testaciones, "Zona Sur")
+                 Dim sur As TreeNode = Nodo(u.tEstaciones, "Zona Sur")
                  sur.Checked = True
                  Clic(sur)
                  Pulsar(f, "Guardar")
@@ -322,13 +322,13 @@ Public Class Pruebas
                               {u.txtUsuario.Text, u.txtPassword.Text, CStr(u.cmbRol.SelectedValue), u.txtNombre.Text, u.txtApellidoP.Text, u.txtApellidoM.Text})
                  Assert.NotNull(u.picFoto.Image)
                  Assert.Equal({"B", "1"}, {u.txtLetra.Text, u.txtZona.Text})
-                 Assert.False(u.CheckBox1.Checked)
+                 Assert.False(u.chkTodasLetras.Checked)
                  Assert.Equal({1, 1, 0, 0, 0}, Nodo(u.tPermisos, "Facturacion").Nodes.Cast(Of TreeNode)().Select(Function(n) n.ImageIndex))
                  Assert.Equal({"Ventas por Estacion"}, u.tReportes.Nodes.Cast(Of TreeNode)().Where(Function(n) n.Checked).Select(Function(n) n.Text))
                  Assert.True(Hijo(Nodo(u.tEspeciales, "Security"), "Editar Rol").Checked)
                  Assert.True(Hijo(Nodo(u.tEspeciales, "Facturacion"), "Reimprimir Facturas").Checked)
-                 Assert.True(Nodo(u.testaciones, "Zona Norte").Checked)
-                 Assert.False(Nodo(u.testaciones, "Zona Sur").Checked)
+                 Assert.True(Nodo(u.tEstaciones, "Zona Norte").Checked)
+                 Assert.False(Nodo(u.tEstaciones, "Zona Sur").Checked)
                  ' The fields follow the signed-in user's permissions.
                  Assert.Equal({True, True, False, False, False}, {u.txtNombre.Enabled, u.txtCorreo.Enabled, u.txtPassword.Enabled, u.cmbRol.Enabled, u.tPermisos.Enabled})
                  ' Security's special permissions need "Editar Permisos Seguridad"; other modules' don't.
@@ -341,10 +341,10 @@ Public Class Pruebas
                  Assert.Equal("Se guardo el usuario correctamente", Estado(f))
                  ' A new user is filled in whole, whatever the fields of the user seen before.
                  Pulsar(f, "Nuevo")
-                 Assert.Equal({True, True, True, True}, {u.txtPassword.Enabled, u.cmbRol.Enabled, u.tPermisos.Enabled, u.testaciones.Enabled})
+                 Assert.Equal({True, True, True, True}, {u.txtPassword.Enabled, u.cmbRol.Enabled, u.tPermisos.Enabled, u.tEstaciones.Enabled})
                  ' A refused save keeps the form; the user then chosen gets only his own stations and fields.
                  u.cmbRol.SelectedValue = 1
-                 Dim sur As TreeNode = Nodo(u.testaciones, "Zona Sur")
+                 Dim sur As TreeNode = Nodo(u.tEstaciones, "Zona Sur")
                  sur.Checked = True
                  Clic(sur)
                  Dim mensaje As New List(Of String)
@@ -353,7 +353,7 @@ Public Class Pruebas
                  Assert.Equal("Usuario", mensaje.FirstOrDefault())
                  ElegirEnBusqueda("Oscar", 1, "Usuario", "operador")
                  Pulsar(f, "Buscar")
-                 Assert.Equal({False, False}, {Nodo(u.testaciones, "Zona Sur").Nodes(0).Checked, u.txtPassword.Enabled})
+                 Assert.Equal({False, False}, {Nodo(u.tEstaciones, "Zona Sur").Nodes(0).Checked, u.txtPassword.Enabled})
                  f.Close()
              End Sub)
         Dim usuario As wsLanbeto.Usuario = ws.BuscarUsuario(0, "operador").First(Function(x) x.Usuario1 = "operador")
