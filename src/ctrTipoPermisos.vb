@@ -64,7 +64,7 @@ Public Class ctrTipoPermisos
     Public Sub Buscar()
         Dim Filtros As New List(Of String)
         Filtros.Add("Modulo")
-        RaiseEvent Busqueda(Me, Filtros, "Modulo", 2, "ID")
+        RaiseEvent Busqueda(Me, Filtros, "Modulo", frmPrincipal.Tipos.Tipos, "ID")
     End Sub
 
     Public Sub Limpiar()

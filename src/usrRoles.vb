@@ -324,7 +324,7 @@ Public Class usrRoles
         Filtros.Add("Nombre")
         ' "ID" is both the returned field and the hidden column, matching the column name built in
         ' RolesDT.
-        RaiseEvent Busqueda(Me, Filtros, "ID", 0, "ID")
+        RaiseEvent Busqueda(Me, Filtros, "ID", frmPrincipal.Tipos.Rol, "ID")
 
     End Sub
 

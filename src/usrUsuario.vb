@@ -27,7 +27,7 @@ Public Class usrUsuario
         FiltrosUsuarios.Add("Usuario")
         FiltrosUsuarios.Add("Nombre")
 
-        RaiseEvent Busqueda(Me, FiltrosUsuarios, "ID", 1, "ID")
+        RaiseEvent Busqueda(Me, FiltrosUsuarios, "ID", frmPrincipal.Tipos.Usuario, "ID")
     End Sub
 
     Public Sub Inicio()
