@@ -108,10 +108,10 @@ Public Class frmPrincipal
         Else
             Select Case Obj.name
                 Case "Roles"
-                    EstadoInicio1()
+                    EstadoInicioRoles()
                     Roles.Limpiar()
                 Case "Usuarios"
-                    EstadoInicio2()
+                    EstadoInicioUsuarios()
                     Usuarios.Limpiar()
                 Case "Tipos"
                     TiposP.Limpiar()
@@ -262,11 +262,11 @@ Public Class frmPrincipal
             AgregarOpcion(TiposP, False, "", My.Resources.application_list_unselected, My.Resources.application_list, PantallaTipo)
             AddHandler TiposP.Busqueda, AddressOf Buscar
             AddHandler TiposP.Mensaje, AddressOf MuestraMensaje
-            AddHandler TiposP.EstadoBusqueda, AddressOf EstadoNuevo3
+            AddHandler TiposP.EstadoBusqueda, AddressOf EstadoNuevo
 
             AgregarOpcion(ConfigP, False, "", My.Resources.fix_unselected, My.Resources.fix, PantallaConfig)
             AddHandler ConfigP.Mensaje, AddressOf MuestraMensaje
-            AddHandler ConfigP.Seleccionado, AddressOf EstadoNuevo3
+            AddHandler ConfigP.Seleccionado, AddressOf EstadoNuevo
 
             ' The first screen the user may open is selected.
             If PantallaRol Then
@@ -299,10 +299,10 @@ Public Class frmPrincipal
     Private Sub frmPrincipal_OpcionSeleccionada(ByVal idx As Integer, ByVal Texto As String) Handles MyBase.OpcionSeleccionada
         Select Case idx
             Case 0
-                EstadoInicio1()
+                EstadoInicioRoles()
                 Roles.Inicio()
             Case 1
-                EstadoInicio2()
+                EstadoInicioUsuarios()
                 Usuarios.Inicio()
             Case 2
                 EstadoInicio()
@@ -315,28 +315,28 @@ Public Class frmPrincipal
     Private Sub frmPrincipal_ErrorVersion() Handles MyBase.ErrorVersion
         Me.Close()
     End Sub
-    Private Sub EstadoInicio1()
+    Private Sub EstadoInicioRoles()
         QuitarBotones()
         If AgregarRol Then AgregarBoton("Nuevo", My.Resources.document, Nothing)
         AgregarBoton("Buscar", My.Resources.zoom, Nothing)
     End Sub
-    Private Sub EstadoNuevo1()
+    Private Sub EstadoNuevoRoles()
         QuitarBotones()
         AgregarBoton("Cancelar", My.Resources.close, Nothing)
         ' Guardar is shown when NuevoRol is True or the user has EditarRol.
         If (Not NuevoRol And EditarRol) Or (NuevoRol) Then AgregarBoton("Guardar", My.Resources.save__2_, Nothing)
     End Sub
-    Private Sub EstadoInicio2()
+    Private Sub EstadoInicioUsuarios()
         QuitarBotones()
         If AgregarUsuario Then AgregarBoton("Nuevo", My.Resources.document, Nothing)
         AgregarBoton("Buscar", My.Resources.zoom, Nothing)
     End Sub
-    Private Sub EstadoNuevo2()
+    Private Sub EstadoNuevoUsuarios()
         QuitarBotones()
         AgregarBoton("Cancelar", My.Resources.close, Nothing)
         AgregarBoton("Guardar", My.Resources.save__2_, Nothing)
     End Sub
-    Private Sub EstadoNuevo3()
+    Private Sub EstadoNuevo()
         QuitarBotones()
         AgregarBoton("Cancelar", My.Resources.close, Nothing)
         AgregarBoton("Guardar", My.Resources.save__2_, Nothing)
@@ -355,35 +355,35 @@ Public Class frmPrincipal
                     Case "Nuevo"
                         Roles.NuevoRol()
                         NuevoRol = True
-                        EstadoNuevo1()
+                        EstadoNuevoRoles()
                     Case "Buscar"
                         NuevoRol = False
-                        EstadoNuevo1()
+                        EstadoNuevoRoles()
                         Roles.BuscarRol()
                     Case "Cancelar"
-                        EstadoInicio1()
+                        EstadoInicioRoles()
                         Roles.Limpiar()
                     Case "Guardar"
                         Roles.Guardar()
-                        EstadoInicio1()
+                        EstadoInicioRoles()
                 End Select
             Case 1
                 Select Case BotonTexto
                     Case "Nuevo"
                         Usuarios.NuevoUsuario()
-                        EstadoNuevo2()
+                        EstadoNuevoUsuarios()
                         NuevoUsuario = True
                     Case "Buscar"
-                        EstadoNuevo2()
+                        EstadoNuevoUsuarios()
                         Usuarios.newUser = False
                         Usuarios.BuscarUsuario()
                         NuevoUsuario = False
                     Case "Cancelar"
-                        EstadoInicio2()
+                        EstadoInicioUsuarios()
                         Usuarios.Limpiar()
                     Case "Guardar"
                         Usuarios.Guardar()
-                        EstadoInicio2()
+                        EstadoInicioUsuarios()
                 End Select
             Case 2
                 Select Case BotonTexto
